@@ -29,7 +29,7 @@ Public Class TiposMovimientosCajasDataSetTests
     End Function
 
     <Fact>
-    Public Sub J1_AddsRowsWithNegativeIdsAndRefusesBadRows()
+    Public Sub AddsRowsWithNegativeIdsAndRefusesBadRows()
         Dim tabla = New TiposMovimientosCajasDataSet().TiposMovimientosCajas
         Dim venta = tabla.AddTiposMovimientosCajasRow("Venta", "V", 1, 2, Alta, Operador, 3, Modificacion, Modificador, 4)
         Dim retiro = tabla.NewTiposMovimientosCajasRow()
@@ -47,7 +47,7 @@ Public Class TiposMovimientosCajasDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J2_FindsAndListsRows()
+    Public Sub FindsAndListsRows()
         Dim tabla = NuevoDataSet("Venta", "Retiro").TiposMovimientosCajas
         Assert.Equal("Retiro", tabla.FindById(-2).Nombre)
         Assert.Null(tabla.FindById(7))
@@ -61,7 +61,7 @@ Public Class TiposMovimientosCajasDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J3_TypedFieldsReadBackTheirOwnColumn()
+    Public Sub TypedFieldsReadBackTheirOwnColumn()
         Dim fila = NuevoDataSet("Caja", "Venta").TiposMovimientosCajas(1)
         Assert.Equal({-2, "Venta", "A1", 11, 21, Alta, Operador, 31, Modificacion, Modificador, 41},
                      {fila.Id, fila.Nombre, fila.Abreviatura, fila.TipoMovimiento, fila.CodTipoAnt, fila.FechaAlta,
@@ -80,7 +80,7 @@ Public Class TiposMovimientosCajasDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J3_NullOptionalFieldsThrowNamingTheColumn()
+    Public Sub NullOptionalFieldsThrowNamingTheColumn()
         Dim fila = NuevoDataSet("Venta").TiposMovimientosCajas(0)
         AssertNulo("Abreviatura", AddressOf fila.SetAbreviaturaNull, AddressOf fila.IsAbreviaturaNull, Function() fila.Abreviatura)
         AssertNulo("TipoMovimiento", AddressOf fila.SetTipoMovimientoNull, AddressOf fila.IsTipoMovimientoNull, Function() fila.TipoMovimiento)
@@ -94,7 +94,7 @@ Public Class TiposMovimientosCajasDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J4_RemovedRowIsNoLongerFound()
+    Public Sub RemovedRowIsNoLongerFound()
         Dim ds = NuevoDataSet("Venta", "Retiro")
         ds.AcceptChanges()
         Dim tabla = ds.TiposMovimientosCajas
@@ -104,7 +104,7 @@ Public Class TiposMovimientosCajasDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J5_RaisesTypedRowEvents()
+    Public Sub RaisesTypedRowEvents()
         Dim tabla = New TiposMovimientosCajasDataSet().TiposMovimientosCajas
         Dim vistos As New List(Of String)
         Dim filas As New List(Of TiposMovimientosCajasDataSet.TiposMovimientosCajasRow)
@@ -135,7 +135,7 @@ Public Class TiposMovimientosCajasDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J6_XmlRoundTripsKeepRowsAndValues()
+    Public Sub XmlRoundTripsKeepRowsAndValues()
         Dim ds = NuevoDataSet("Venta", "Retiro")
         Dim xml As New StringWriter
         ds.WriteXml(xml, XmlWriteMode.WriteSchema)
@@ -157,7 +157,7 @@ Public Class TiposMovimientosCajasDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J6_SchemaExporterTakesTheTypedSchema()
+    Public Sub SchemaExporterTakesTheTypedSchema()
         Dim schemas As New XmlSchemas
         Dim exportador As New XmlSchemaExporter(schemas)
         Dim importador As New XmlReflectionImporter
@@ -174,7 +174,7 @@ Public Class TiposMovimientosCajasDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J7_BinaryFormatterKeepsTheTypedTable()
+    Public Sub BinaryFormatterKeepsTheTypedTable()
         For Each modo In {SchemaSerializationMode.IncludeSchema, SchemaSerializationMode.ExcludeSchema}
             Dim ds = NuevoDataSet("Venta", "Retiro")
             ds.SchemaSerializationMode = modo
@@ -185,7 +185,7 @@ Public Class TiposMovimientosCajasDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J7_BinaryRemotingFormatKeepsTheTypedTable()
+    Public Sub BinaryRemotingFormatKeepsTheTypedTable()
         AppContext.SetSwitch("Switch.System.Data.AllowUnsafeSerializationFormatBinary", True)
         Dim ds = NuevoDataSet("Venta", "Retiro")
         ds.RemotingFormat = SerializationFormat.Binary
@@ -194,7 +194,7 @@ Public Class TiposMovimientosCajasDataSetTests
     End Sub
 
     <Fact>
-    Public Sub J8_CopiesKeepTheTypedShape()
+    Public Sub CopiesKeepTheTypedShape()
         Dim ds = NuevoDataSet("Venta")
         ds.SchemaSerializationMode = SchemaSerializationMode.ExcludeSchema
         Dim clon = CType(ds.Clone(), TiposMovimientosCajasDataSet)
